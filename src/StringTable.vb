@@ -7,12 +7,12 @@ Partial Friend Class StringTable
     ''' stored in a fixed byte range of it. A text is decoded on its first request, and the result
     ''' is reused for every later request.
     ''' </summary>
-    Friend Shared EncodedData As Byte()
+    Friend Shared EncodedData As Byte() = New Byte(5476) {}
     ''' <summary>
     ''' Cache is indexed by the same number as the getter name. Its valid indices run from 0 to 436,
     ''' so it needs a length of at least 437.
     ''' </summary>
-    Friend Shared Cache As String()
+    Friend Shared Cache As String() = New String(436) {}
 
     ''' <summary>
     ''' Decodes count bytes of EncodedData starting at offset, then stores the text in Cache(index).
