@@ -63,7 +63,8 @@ Public Class StringTableTests
         StringTable.EncodedData = Nothing
         Assert.Throws(Of ArgumentNullException)(Function() StringTable.GetString2())
         Assert.Null(StringTable.Cache(2))
-        StringTable.EncodedData = TestTable()
-        Assert.Equal(Encoding.UTF8.GetString(TestTable(), 33, 12), StringTable.GetString2())
+        Dim data As Byte() = TestTable()
+        StringTable.EncodedData = data
+        Assert.Equal(Encoding.UTF8.GetString(data, 33, 12), StringTable.GetString2())
     End Sub
 End Class
